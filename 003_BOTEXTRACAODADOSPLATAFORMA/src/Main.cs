@@ -2,18 +2,14 @@ using System.Collections.Generic;
 using System.Activities;
 using System.Activities.Expressions;
 using System.Activities.Statements;
-using System.Activities.Validation;
 using System.Activities.XamlIntegration;
 using Microsoft.VisualBasic.Activities;
 using System;
 using System.Diagnostics;
 using System.Net.Mail;
 using System.Xml;
-using UiPath.Core;
 using UiPath.Core.Activities;
 using System.Windows.Markup;
-using GlobalVariablesNamespace;
-using GlobalConstantsNamespace;
 using UiPath.Form.Activities;
 using System.Reflection;
 using Microsoft.VisualBasic.CompilerServices;
@@ -27,11 +23,6 @@ namespace BOT_EXTRACAO_DADOS_PLATAFORMA
     [System.ComponentModel.CategoryAttribute("BOT_EXTRACAO_DADOS_PLATAFORMA")]
     public partial class Main: System.Activities.Activity
     {
-        /// <summary>
-        /// Internal lookup table from element object to its string reference id.
-        /// </summary>
-        internal Dictionary<object, String> IdRefDictionary { get; set; }
-
         /// <summary>
         /// Sets up the workflow entry activity. It records the expression imports and assemblies,
         /// points Implementation at the body builder, and links the compiled expressions.
@@ -117,6 +108,84 @@ namespace BOT_EXTRACAO_DADOS_PLATAFORMA
             // references mapped to string ids, so two equal but separate objects get separate
             // entries.
             this.IdRefDictionary = new Dictionary<System.Object, System.String>();
+        }
+
+        /// <summary>
+        /// Builds the workflow body: takes the four form values from makeForm.xaml, then logs the
+        /// stream status of the service five times, counting from 0, and ends on "Finalizado".
+        /// </summary>
+        private System.Activities.Activity GetImplementation()
+        {
+            return (Sequence)Init(new Sequence()
+            {
+                DisplayName = "Main",
+                Variables =
+                {
+                    new Variable<String>("_global_timeout_value"),
+                    new Variable<String>("_global_stream_status"),
+                    new Variable<String>("_global_servico"),
+                    new Variable<String>("_global_form_btn")
+                },
+                Activities =
+                {
+                    (InvokeWorkflowFile)Init(new InvokeWorkflowFile()
+                    {
+                        WorkflowFileName = "makeForm.xaml",
+                        Arguments =
+                        {
+                            { "servico", new OutArgument<String>(new VisualBasicReference<String>("_global_servico")) },
+                            { "form_btn", new OutArgument<String>(new VisualBasicReference<String>("_global_form_btn")) },
+                            { "timeout_value", new OutArgument<String>(new VisualBasicReference<String>("_global_timeout_value")) },
+                            { "stream_status", new OutArgument<String>(new VisualBasicReference<String>("_global_stream_status")) }
+                        }
+                    }, "InvokeWorkflowFile_1"),
+                    (Sequence)Init(new Sequence()
+                    {
+                        Variables =
+                        {
+                            new Variable<Int32>("_contador")
+                        },
+                        Activities =
+                        {
+                            (Assign<Int32>)Init(new Assign<Int32>()
+                            {
+                                To = new OutArgument<Int32>(new VisualBasicReference<Int32>("_contador")),
+                                Value = 0
+                            }, "Assign_1"),
+                            (While)Init(new While()
+                            {
+                                Condition = new VisualBasicValue<Boolean>("_contador < 5"),
+                                Body = (Sequence)Init(new Sequence()
+                                {
+                                    Activities =
+                                    {
+                                        (Assign<String>)Init(new Assign<String>()
+                                        {
+                                            To = new OutArgument<String>(new VisualBasicReference<String>("_global_stream_status")),
+                                            Value = new InArgument<String>(new VisualBasicValue<String>(@"""Serviço: "" + _global_servico + "" | "" + ""Status: "" + _contador.ToString"))
+                                        }, "Assign_2"),
+                                        (LogMessage)Init(new LogMessage()
+                                        {
+                                            Message = new InArgument<Object>(new VisualBasicValue<Object>("_global_stream_status")),
+                                            Level = new InArgument<LogLevel>(new VisualBasicValue<LogLevel>("UiPath.Core.Activities.LogLevel.Info"))
+                                        }, "LogMessage_1"),
+                                        (Assign<Int32>)Init(new Assign<Int32>()
+                                        {
+                                            To = new OutArgument<Int32>(new VisualBasicReference<Int32>("_contador")),
+                                            Value = new InArgument<Int32>(new VisualBasicValue<Int32>("_contador + 1"))
+                                        }, "Assign_3")
+                                    }
+                                }, "Sequence_3")
+                            }, "While_1")
+                        }
+                    }, "Sequence_2"),
+                    (Assign<String>)Init(new Assign<String>()
+                    {
+                        To = new OutArgument<String>(new VisualBasicReference<String>("_global_stream_status")),
+                        Value = "Finalizado"
+                    }, "Assign_4")
+                }
+            }, "Sequence_1");
         }
     }
 }
