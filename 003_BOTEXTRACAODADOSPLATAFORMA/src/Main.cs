@@ -176,14 +176,14 @@ namespace BOT_EXTRACAO_DADOS_PLATAFORMA
                                         }, "Assign_3")
                                     }
                                 }, "Sequence_3")
-                            }, "While_1")
+                            }, "While_1"),
+                            (Assign<String>)Init(new Assign<String>()
+                            {
+                                To = new OutArgument<String>(new VisualBasicReference<String>("_global_stream_status")),
+                                Value = "Finalizado"
+                            }, "Assign_4")
                         }
-                    }, "Sequence_2"),
-                    (Assign<String>)Init(new Assign<String>()
-                    {
-                        To = new OutArgument<String>(new VisualBasicReference<String>("_global_stream_status")),
-                        Value = "Finalizado"
-                    }, "Assign_4")
+                    }, "Sequence_2")
                 }
             }, "Sequence_1");
         }
