@@ -4,7 +4,7 @@ using System.Linq;
 using System.Text.RegularExpressions;
 using Xunit;
 
-// Each job through the start, as the robot runs it, with the form's answers on standard input.
+// Runs each workflow path through the start, as the robot does, with the form's answers on standard input.
 public class RobotTests
 {
     private const string Answers = "Netflix\nIniciar\n30\nAo vivo\n";
